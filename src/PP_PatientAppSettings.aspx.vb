@@ -31,9 +31,7 @@ Partial Public Class PP_PatientAppSettings
             SvingMasg.InnerText = "Saving..."
 
             Dim _PatientAppSettingsDto As New PatientAppSettingsDto
-            ' The limit is checked before single quotes are doubled, so a 250-character text with
-            ' 4 quotes passes here and reaches the DTO as 254 characters. The editor's Text is its
-            ' HTML, so markup counts toward the 250.
+            ' The editor's Text is its HTML, so markup counts toward the 250.
             If txtAboutDescription.Text.Length > 250 Then
                 _genFun.RunScript(Me, "ShowError('Warning','About Description Character Limit Exceeded');", True)
                 txtAboutDescription.Focus()
@@ -61,10 +59,8 @@ Partial Public Class PP_PatientAppSettings
                 .Documents = cmbDocuments.SelectedValue
                 .EnablePasswordProtection = cmbPasswordProtection.SelectedValue
                 .EnableTeleConsultation = cmbTeleConsultation.SelectedValue
-                ' Every single quote in free-text fields is doubled before storage, so "O'Neil"
-                ' reaches the DTO as "O''Neil". Dropdown values are passed as they are.
-                .PasswordHint = txtPasswordHint.Value.Replace("'", "''")
-                .CallcenterEmail = txtCallcenterEmail.Value.Replace("'", "''")
+                .PasswordHint = txtPasswordHint.Value
+                .CallcenterEmail = txtCallcenterEmail.Value
                 ' Val takes the leading numeric part and never throws: "30 days" gives 30, and
                 ' blank or non-numeric text gives 0.
                 .DateLimit = Val(txtDateLimits.Value.Trim)
@@ -72,25 +68,25 @@ Partial Public Class PP_PatientAppSettings
                 ' rounds halves to even ("90.5" gives 90) and throws OverflowException beyond the
                 ' Int32 range, which ends up in this method's catch.
                 .DefCountryCode = CInt(Val(txtDefCountryCode.Value.Trim))
-                .Apptoken = txtApptoken.Value.Replace("'", "''")
-                .MessageUrl = txtMessageUrl.Value.Replace("'", "''")
-                .PaymentgatewayUrl = txtPaymentgatewayUrl.Value.Replace("'", "''")
-                .HospitalAddress = txthospitalAddress.Value.Replace("'", "''")
-                .AboutDescription = txtAboutDescription.Text.Replace("'", "''")
-                .Website = txtWebsite.Value.Replace("'", "''")
-                .TermsnConditions = txtTermsnConditions.Value.Replace("'", "''")
-                .PolicyLink = txtPolicyLink.Value.Replace("'", "''")
-                .OtptextFormat = txtOtptextFormat.Value.Replace("'", "''")
-                .AppoinmentHint = txtAppoinmentHint.Value.Replace("'", "''")
-                .EmergencyLbl = txtEmergencyLbl.Value.Replace("'", "''")
-                .LoginScreenLbl1 = txtLoginScreenLbl1.Value.Replace("'", "''")
-                .LoginScreenLbl2 = txtLoginScreenLbl2.Value.Replace("'", "''")
-                .LoginScreenLbl3 = txtLoginScreenLbl3.Value.Replace("'", "''")
-                .FtpfilespublicUrl = txtFtpfilespublicUrl.Value.Replace("'", "''")
-                .TokenTracking = txtTokenTracking.Value.Replace("'", "''")
+                .Apptoken = txtApptoken.Value
+                .MessageUrl = txtMessageUrl.Value
+                .PaymentgatewayUrl = txtPaymentgatewayUrl.Value
+                .HospitalAddress = txthospitalAddress.Value
+                .AboutDescription = txtAboutDescription.Text
+                .Website = txtWebsite.Value
+                .TermsnConditions = txtTermsnConditions.Value
+                .PolicyLink = txtPolicyLink.Value
+                .OtptextFormat = txtOtptextFormat.Value
+                .AppoinmentHint = txtAppoinmentHint.Value
+                .EmergencyLbl = txtEmergencyLbl.Value
+                .LoginScreenLbl1 = txtLoginScreenLbl1.Value
+                .LoginScreenLbl2 = txtLoginScreenLbl2.Value
+                .LoginScreenLbl3 = txtLoginScreenLbl3.Value
+                .FtpfilespublicUrl = txtFtpfilespublicUrl.Value
+                .TokenTracking = txtTokenTracking.Value
                 .ShowBookingId = cmbShowbookingId.SelectedValue
                 .FeedbackSlNo = cmbFeedBack.SelectedValue
-                .HostUrl = txtHosturl.Value.Replace("'", "''")
+                .HostUrl = txtHosturl.Value
             End With
 
             ' On a failed save the method exits without reloading, so the form keeps the values
