@@ -10,6 +10,15 @@ Namespace CKEditor.NET
             TextMode = System.Web.UI.WebControls.TextBoxMode.MultiLine
         End Sub
 
+        ' Mono's TextBox indents the text after the text area's opening tag, which would add a tab
+        ' to the posted text at each save: the text is written here without it.
+        Protected Overrides Sub Render(ByVal writer As System.Web.UI.HtmlTextWriter)
+            RenderBeginTag(writer)
+            writer.Write(vbCrLf)
+            System.Web.HttpUtility.HtmlEncode(Text, writer)
+            RenderEndTag(writer)
+        End Sub
+
         Public Property BasePath As String
 
         Public Property ExtraPlugins As String
