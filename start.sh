@@ -8,11 +8,16 @@ RUN=/tmp/patientapp
 PG=/usr/lib/postgresql/15/bin
 PG_PORT=5433 MONO_PORT=9100 WEB_PORT=8080
 
+# Ends the processes whose command line holds $1, and waits until they are gone.
+end() {
+    pkill ${2:-} -f "$1" || true
+    while pgrep -f "$1" >/dev/null; do sleep 0.2; done
+}
 stop() {
-    [ -f $RUN/nginx.pid ] && nginx -c $RUN/nginx.conf -s stop 2>/dev/null || true
-    [ -f $RUN/mono.pid ] && kill "$(cat $RUN/mono.pid)" 2>/dev/null || true
-    rm -f $RUN/mono.pid
-    [ -d $RUN/pgdata ] && su postgres -c "$PG/pg_ctl -D $RUN/pgdata -m fast stop" >/dev/null 2>&1 || true
+    end "nginx -c $RUN/nginx.conf"
+    end "fastcgi-mono-server4.exe .*/socket=tcp:127.0.0.1:$MONO_PORT"
+    end "bin/postgres -D $RUN/pgdata" -INT
+    rm -f $RUN/pgdata/postmaster.pid
 }
 if [ "${1:-}" = stop ]; then stop; exit 0; fi
 
@@ -34,12 +39,11 @@ mkdir -p $RUN
 chown postgres $RUN
 [ -f $RUN/pgdata/PG_VERSION ] || su postgres -c "$PG/initdb -D $RUN/pgdata -A trust -U postgres" >/dev/null
 su postgres -c "$PG/pg_ctl -D $RUN/pgdata -l $RUN/postgres.log -w start -o '-p $PG_PORT -k $RUN -c listen_addresses=127.0.0.1'" >/dev/null
-export PGHOST=127.0.0.1 PGPORT=$PG_PORT PGUSER=postgres
+export PGHOST=127.0.0.1 PGPORT=$PG_PORT PGUSER=postgres PGOPTIONS=--client-min-messages=warning
 psql -d postgres -tAc "SELECT 1 FROM pg_database WHERE datname = 'patientapp'" | grep -q 1 || createdb patientapp
 psql -d patientapp -q -v ON_ERROR_STOP=1 -f src/schema.sql
 
 nohup fastcgi-mono-server4 /applications=/:$ROOT/site/ /socket=tcp:127.0.0.1:$MONO_PORT >$RUN/mono.log 2>&1 &
-echo $! >$RUN/mono.pid
 
 cat >$RUN/nginx.conf <<CONF
 user root;
