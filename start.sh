@@ -23,7 +23,7 @@ if [ "${1:-}" = stop ]; then stop; exit 0; fi
 
 missing=()
 for p in mono-complete mono-fastcgi-server4 nginx-light libjs-jquery llvm; do
-    dpkg -s $p >/dev/null 2>&1 || missing+=($p)
+    dpkg-query -W -f '${Status}' $p 2>/dev/null | grep -q "ok installed" || missing+=($p)
 done
 if [ ${#missing[@]} -gt 0 ]; then
     apt-get update
