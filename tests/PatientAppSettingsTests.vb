@@ -65,19 +65,14 @@ Public Class PatientAppSettingsTests
 
     <Fact>
     Public Sub OpenWhenTheSettingsCannotBeReadWarnsAndLogs()
-        Dim _logged As Integer = LogText().Length
-        Sql("ALTER TABLE MOBILE_SETTINGS RENAME TO MOBILE_SETTINGS_AWAY")
-        Try
-            Dim _page As String = Open()
-            Assert.Contains("ShowError('Warning','Failed To Load Patient App Settings ');", _page)
-            Assert.DoesNotContain(Loaded, _page)
-            Dim _entry As String = LogText().Substring(_logged)
-            Assert.Contains("FillPatientAppSettings", _entry)
-            Assert.Contains("PostgresException", _entry)
-            Assert.Contains("relation ""mobile_settings"" does not exist", _entry)
-        Finally
-            Sql("ALTER TABLE MOBILE_SETTINGS_AWAY RENAME TO MOBILE_SETTINGS")
-        End Try
+        Dim _page As String = Nothing
+        Dim _entry As String = LoggedWithoutSettingsTable(Sub() _page = Open())
+
+        Assert.Contains("ShowError('Warning','Failed To Load Patient App Settings ');", _page)
+        Assert.DoesNotContain(Loaded, _page)
+        Assert.Contains("FillPatientAppSettings", _entry)
+        Assert.Contains("PostgresException", _entry)
+        Assert.Contains("relation ""mobile_settings"" does not exist", _entry)
     End Sub
 
     <Fact>

@@ -51,15 +51,11 @@ Public Class SaveRulesTests
     <Fact>
     Public Sub ASaveTheDatabaseRefusesShowsAnErrorAndIsLogged()
         Dim _page As String = Open()
-        Dim _logged As Integer = LogText().Length
-        Sql("ALTER TABLE MOBILE_SETTINGS RENAME TO MOBILE_SETTINGS_AWAY")
-        Try
-            Assert.Contains("ShowError('Warning','Error On Updating Settings');", Save(_page, New Dictionary(Of String, String)))
-            Dim _entry As String = LogText().Substring(_logged)
-            Assert.Contains("SavePatientAppSettings", _entry)
-            Assert.Contains("relation ""mobile_settings"" does not exist", _entry)
-        Finally
-            Sql("ALTER TABLE MOBILE_SETTINGS_AWAY RENAME TO MOBILE_SETTINGS")
-        End Try
+        Dim _answer As String = Nothing
+        Dim _entry As String = LoggedWithoutSettingsTable(Sub() _answer = Save(_page, New Dictionary(Of String, String)))
+
+        Assert.Contains("ShowError('Warning','Error On Updating Settings');", _answer)
+        Assert.Contains("SavePatientAppSettings", _entry)
+        Assert.Contains("relation ""mobile_settings"" does not exist", _entry)
     End Sub
 End Class

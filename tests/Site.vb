@@ -83,6 +83,21 @@ Module Site
         Return _dt.Rows.Cast(Of DataRow)().SingleOrDefault()
     End Function
 
+    ''' <summary>
+    ''' Runs the action with the settings table renamed away, so that the site cannot read or write
+    ''' it, and returns what the site logged meanwhile.
+    ''' </summary>
+    Public Function LoggedWithoutSettingsTable(ByVal _action As Action) As String
+        Dim _logged As Integer = LogText().Length
+        Sql("ALTER TABLE MOBILE_SETTINGS RENAME TO MOBILE_SETTINGS_AWAY")
+        Try
+            _action()
+        Finally
+            Sql("ALTER TABLE MOBILE_SETTINGS_AWAY RENAME TO MOBILE_SETTINGS")
+        End Try
+        Return LogText().Substring(_logged)
+    End Function
+
     ''' <summary>The site's error log, App_Data/ErrorLog.txt under the site folder.</summary>
     Public Function LogText() As String
         Dim _folder As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)

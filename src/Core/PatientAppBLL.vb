@@ -1,5 +1,3 @@
-Imports Cylaza.Mediware.CAS.Domain
-
 Namespace Cylaza.Mediware.CAS.Core
     ''' <summary>
     ''' Reads and saves the settings of the patients' mobile app, and lists the feedback forms, in
@@ -26,7 +24,7 @@ Namespace Cylaza.Mediware.CAS.Core
         ''' Writes each setting to the column that the page loads its control from. True when the
         ''' row was written; False when there was no row or the database refused, which is logged.
         ''' </summary>
-        Public Function SavePatientAppSettings(ByVal _dto As PatientAppSettingsDto) As Boolean
+        Public Function SavePatientAppSettings(ByVal _dto As Domain.PatientAppSettingsDto) As Boolean
             Try
                 Dim _columns As New Dictionary(Of String, Object) From {
                     {"MSC_APPTCANCELAVAILABLE", _dto.AppCancel},
