@@ -42,8 +42,9 @@ Public Class PatientAppSettingsTests
         Assert.True(IsDBNull(_row("MSN_FBSLNO")))
         Assert.Contains("ShowError('Info','Data Updated Successfully');", _answer)
         Assert.Contains(Loaded, _answer)
-        Assert.Equal("O'Neil", Fields(_answer)("txtPasswordHint"))
-        Assert.Equal("30", Fields(_answer)("txtDateLimits"))
+        Dim _shown = Fields(_answer)
+        Assert.Equal("O'Neil", _shown("txtPasswordHint"))
+        Assert.Equal("30", _shown("txtDateLimits"))
     End Sub
 
     <Fact>

@@ -64,11 +64,8 @@ Module Site
             "DELETE FROM FEEDBACK_FORMS; INSERT INTO FEEDBACK_FORMS VALUES (1, 'General'), (2, 'Discharge')")
     End Sub
 
-    Public Sub Sql(ByVal _text As String, ParamArray _values() As Object)
+    Public Sub Sql(ByVal _text As String)
         Using _con As New NpgsqlConnection(ConnectionString), _cmd As New NpgsqlCommand(_text, _con)
-            For i As Integer = 0 To _values.Length - 1
-                _cmd.Parameters.AddWithValue("p" & i, _values(i))
-            Next
             _con.Open()
             _cmd.ExecuteNonQuery()
         End Using
