@@ -32,7 +32,8 @@ Public Class PatientAppSettingsTests
 
     <Fact>
     Public Sub SaveStoresTheEditsAndShowsThemAgain()
-        Sql("UPDATE MOBILE_SETTINGS SET MSN_FBSLNO = 1")
+        ' The About text is the editor's HTML, and the page refuses a request that posts markup.
+        Sql("UPDATE MOBILE_SETTINGS SET MSN_FBSLNO = 1, MSC_DESCRIPTION = '<p>Open <b>24</b> hours</p>'")
         Dim _answer As String = Save(Open(), New Dictionary(Of String, String) From {
             {"txtPasswordHint", "O'Neil"}, {"txtDateLimits", "30 days"}, {"cmbFeedBack", ""}})
 
@@ -40,6 +41,7 @@ Public Class PatientAppSettingsTests
         Assert.Equal("O'Neil", _row("MSC_PASSWORDHINT"))
         Assert.Equal(30, _row("MSN_DATELIMIT"))
         Assert.True(IsDBNull(_row("MSN_FBSLNO")))
+        Assert.Equal("<p>Open <b>24</b> hours</p>", _row("MSC_DESCRIPTION"))
         Assert.Contains("ShowError('Info','Data Updated Successfully');", _answer)
         Assert.Contains(Loaded, _answer)
         Dim _shown = Fields(_answer)

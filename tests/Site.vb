@@ -28,8 +28,8 @@ Module Site
     End Function
 
     ''' <summary>
-    ''' What a browser would post from the page: each named input's value, each list's selected
-    ''' (or else first) option and each text area's text.
+    ''' What a browser would post from the page: each named input's value and each list's selected
+    ''' (or else first) option.
     ''' </summary>
     Public Function Fields(ByVal _page As String) As Dictionary(Of String, String)
         Dim _fields As New Dictionary(Of String, String)
@@ -41,9 +41,6 @@ Module Site
             Dim _options = Regex.Matches(_list.Value, "<option [^>]*>").Cast(Of Match)().Select(Function(o) o.Value).ToList()
             Dim _chosen As String = If(_options.FirstOrDefault(Function(o) o.Contains("selected=")), _options.First())
             _fields(Attribute(_list.Value, "name")) = Attribute(_chosen, "value")
-        Next
-        For Each _area As Match In Regex.Matches(_page, "(<textarea [^>]*>)\r?\n?(.*?)</textarea>", RegexOptions.Singleline)
-            _fields(Attribute(_area.Groups(1).Value, "name")) = WebUtility.HtmlDecode(_area.Groups(2).Value)
         Next
         Return _fields
     End Function
