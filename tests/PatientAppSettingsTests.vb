@@ -32,8 +32,9 @@ Public Class PatientAppSettingsTests
 
     <Fact>
     Public Sub SaveStoresTheEditsAndShowsThemAgain()
-        ' The About text is the editor's HTML, and the page refuses a request that posts markup.
-        Sql("UPDATE MOBILE_SETTINGS SET MSN_FBSLNO = 1, MSC_DESCRIPTION = '<p>Open <b>24</b> hours</p>'")
+        ' The About text is the editor's HTML, and the page refuses a request that posts markup;
+        ' the label is not ASCII. Both are saved again as they are stored.
+        Sql("UPDATE MOBILE_SETTINGS SET MSN_FBSLNO = 1, MSC_DESCRIPTION = '<p>Open <b>24</b> hours</p>', MSC_EMERGENCYLABEL = 'Notfall: Café'")
         Dim _answer As String = Save(Open(), New Dictionary(Of String, String) From {
             {"txtPasswordHint", "O'Neil"}, {"txtDateLimits", "30 days"}, {"cmbFeedBack", ""}})
 
@@ -42,6 +43,7 @@ Public Class PatientAppSettingsTests
         Assert.Equal(30, _row("MSN_DATELIMIT"))
         Assert.True(IsDBNull(_row("MSN_FBSLNO")))
         Assert.Equal("<p>Open <b>24</b> hours</p>", _row("MSC_DESCRIPTION"))
+        Assert.Equal("Notfall: Café", _row("MSC_EMERGENCYLABEL"))
         Assert.Contains("ShowError('Info','Data Updated Successfully');", _answer)
         Assert.Contains(Loaded, _answer)
         Dim _shown = Fields(_answer)

@@ -6,10 +6,15 @@ Module Site
     Public Const PageUrl As String = "http://127.0.0.1:8080/PP/PatientAppSettings.aspx"
     Public Const ConnectionString As String = "Host=127.0.0.1;Port=5433;Database=patientapp;Username=postgres"
 
-    ''' <summary>The page's answer to a GET.</summary>
+    ''' <summary>
+    ''' The page's answer to a GET, read as a browser reads it: in the charset that its header or
+    ''' its markup declares, or else in windows-1252.
+    ''' </summary>
     Public Function Open() As String
         Using _client As New WebClient
-            Return _client.DownloadString(PageUrl)
+            Dim _bytes As Byte() = _client.DownloadData(PageUrl)
+            Dim _declared As Match = Regex.Match(_client.ResponseHeaders("Content-Type") & Text.Encoding.ASCII.GetString(_bytes, 0, Math.Min(1024, _bytes.Length)), "charset=""?([\w-]+)")
+            Return Text.Encoding.GetEncoding(If(_declared.Success, _declared.Groups(1).Value, "windows-1252")).GetString(_bytes)
         End Using
     End Function
 
