@@ -15,15 +15,16 @@ Namespace CKEditor.NET
         ' opening tag without the indent that Mono's TextBox puts there, which would add a tab to
         ' the text at each save.
         Protected Overrides Sub Render(ByVal writer As System.Web.UI.HtmlTextWriter)
+            Dim _field As String = ClientID & "_Posted"
             writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Id, ClientID & "_Posted")
+            writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Id, _field)
             writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Value, Uri.EscapeDataString(Text))
             writer.RenderBeginTag(System.Web.UI.HtmlTextWriterTag.Input)
             writer.RenderEndTag()
             writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Id, ClientID)
             writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Tabindex, TabIndex.ToString())
-            writer.AddAttribute("oninput", "document.getElementById('" & ClientID & "_Posted').value = encodeURIComponent(this.value);")
+            writer.AddAttribute("oninput", "document.getElementById('" & _field & "').value = encodeURIComponent(this.value);")
             ControlStyle.AddAttributesToRender(writer, Me)
             writer.RenderBeginTag(System.Web.UI.HtmlTextWriterTag.Textarea)
             writer.Write(vbCrLf)
