@@ -91,8 +91,7 @@ Partial Public Class PP_PatientAppSettings
 
             ' On a failed save the method exits without reloading, so the form keeps the values
             ' the user posted.
-            Dim _Status As Boolean = False
-            _Status = _PatientAppBll.SavePatientAppSettings(_PatientAppSettingsDto)
+            Dim _Status As Boolean = _PatientAppBll.SavePatientAppSettings(_PatientAppSettingsDto)
             If _Status = True Then
                 ' Reloading shows the stored values and rebinds the feedback list after a
                 ' successful save.
@@ -119,8 +118,7 @@ Partial Public Class PP_PatientAppSettings
     ''' </summary>
     Private Sub FillPatientAppSettings()
         Try
-            Dim dt As New DataTable
-            dt = _PatientAppBll.GetPatientAppSettings()
+            Dim dt As DataTable = _PatientAppBll.GetPatientAppSettings()
             _genFun.RunScript(Me, "$('#DivMain').slideDown(300);", True)
             ' The feedback list must be rebound before MSN_FBSLNO is applied further down, or that
             ' SelectedValue would have no matching item.
@@ -382,9 +380,8 @@ Partial Public Class PP_PatientAppSettings
             Dim _itemDefault As New ListItem("------Select------", "")
 
             Dim _dtFolders As DataTable
-            Dim _objBLL As New PatientAppBLL
 
-            _dtFolders = _objBLL.GetFeedbackForms()
+            _dtFolders = _PatientAppBll.GetFeedbackForms()
             cmbFeedBack.DataSource = _dtFolders
             cmbFeedBack.DataTextField = "FBC_FORMNAME"
             cmbFeedBack.DataValueField = "FB_SLNO"
