@@ -379,10 +379,10 @@ Partial Public Class PP_PatientAppSettings
         Try
             Dim _itemDefault As New ListItem("------Select------", "")
 
-            Dim _dtFolders As DataTable
+            Dim _dtFeedbackForms As DataTable
 
-            _dtFolders = _PatientAppBll.GetFeedbackForms()
-            cmbFeedBack.DataSource = _dtFolders
+            _dtFeedbackForms = _PatientAppBll.GetFeedbackForms()
+            cmbFeedBack.DataSource = _dtFeedbackForms
             cmbFeedBack.DataTextField = "FBC_FORMNAME"
             cmbFeedBack.DataValueField = "FB_SLNO"
             cmbFeedBack.DataBind()
